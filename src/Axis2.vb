@@ -1,0 +1,20 @@
+Option Strict Off
+Option Explicit On
+Friend Class Axis2
+	Inherits System.Windows.Forms.Form
+	
+	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+		axis = SelectAxis.SelectedIndex + 1
+		Dim a, b As Object
+		MSTEP3_BACK_HOME(0, axis, a, b)
+		Me.Close()
+	End Sub
+	
+	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+		Me.Close()
+	End Sub
+	
+	Private Sub Axis2_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+		SelectAxis.SelectedIndex = axis - 1
+	End Sub
+End Class

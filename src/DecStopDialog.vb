@@ -1,0 +1,27 @@
+Option Strict Off
+Option Explicit On
+Partial Friend Class DecStopDialog
+	Inherits System.Windows.Forms.Form
+
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        Project1.Module1.axis = SelectAxis.SelectedIndex + 1
+
+
+        MSTEP3_DEC_STOP(0, axis)
+
+        Me.Close()
+    End Sub
+
+    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+          Me.Close()
+    End Sub
+
+    Private Sub DecStopDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+
+
+        ' Both dialogs share the module-level axis, so this shows the last axis picked in either;
+        ' subtracting 1 undoes the one-based numbering.
+        SelectAxis.SelectedIndex = axis - 1
+
+    End Sub
+End Class

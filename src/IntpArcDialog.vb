@@ -1,0 +1,40 @@
+Option Strict Off
+Option Explicit On
+
+Friend Class IntpArcDialog
+	Inherits System.Windows.Forms.Form
+	
+	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+		x = Val(eXPoint.Text)
+		y = Val(eYPoint.Text)
+		Radius = Val(eRadius.Text)
+		direction = SelectDir.SelectedIndex
+		speed = Val(eSpeed.Text)
+		' Plane is kept 1-based, so Activated subtracts 1 to restore the index.
+		plane = SelectPlane.SelectedIndex + 1
+		
+		MSTEP3_INTP_ARC02(0, plane, x, y, Radius, direction, speed, 0)
+		' Polls until MSTEP3_INTP_STOP returns 0, while DoEvents keeps the form responsive.
+		Do 
+			Application.DoEvents()
+		Loop While MSTEP3_INTP_STOP() <> 0
+		Close()
+	End Sub
+	
+	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+		Close()
+	End Sub
+	
+	
+	''' <summary>
+	''' Runs on every activation and refills the fields from the stored values.
+	''' </summary>
+	Private Sub IntpArcDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+		eXPoint.Text = Str(x)
+		eYPoint.Text = Str(y)
+		eRadius.Text = Str(Radius)
+		SelectDir.SelectedIndex = direction
+		eSpeed.Text = Str(speed)
+		SelectPlane.SelectedIndex = plane - 1
+	End Sub
+End Class

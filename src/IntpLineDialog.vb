@@ -1,0 +1,40 @@
+Option Strict Off
+Option Explicit On 
+Partial Friend Class IntpLineDialog
+	Inherits System.Windows.Forms.Form
+	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+
+		x = Val(eXPulse.Text)
+		y = Val(eYPulse.Text)
+		speed = Val(eSpeed.Text)
+		Plane = SelectPlane.SelectedIndex + 1
+		
+		MSTEP3_INTP_LINE02(0, Plane, x, y, speed, 0)
+		
+		' Polls until the card reports zero, pumping messages so the dialog keeps repainting
+		' meanwhile.
+		Do
+			System.Windows.Forms.Application.DoEvents()
+		Loop While MSTEP3_INTP_STOP() <> 0
+		Me.Close()
+		
+	End Sub
+	
+	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+		
+		Me.Close()
+	End Sub
+	
+
+	Private Sub IntpLineDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+		
+		eXPulse.Text = Str(x)
+		eYPulse.Text = Str(y)
+		eSpeed.Text = Str(speed)
+		
+		' Plane is stored one-based, so a Plane of 0 gives index -1, which leaves no plane
+		' selected.
+		SelectPlane.SelectedIndex = Plane - 1
+		
+	End Sub
+End Class

@@ -1,0 +1,26 @@
+Friend Class IntpPulseDialog
+	Inherits System.Windows.Forms.Form
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        ' Val gives 0 for empty or non-numeric text and reads only the leading number, so "12ab"
+        ' becomes 12.
+        XPulse = CType(Val(eXPulse.Text), Integer)
+        YPulse = CType(Val(eYPulse.Text), Integer)
+        ZPulse = CType(Val(eZPulse.Text), Integer)
+        Call MSTEP3_INTP_PULSE(0, XPulse, YPulse, ZPulse)
+        Me.Close()
+    End Sub
+
+    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Runs on every activation, replacing any unsaved edits with the stored values.
+    ''' </summary>
+    Private Sub IntpPulseDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+        eXPulse.Text = Str(XPulse)
+        eYPulse.Text = Str(YPulse)
+        eZPulse.Text = Str(ZPulse)
+    End Sub
+
+End Class
