@@ -5,8 +5,7 @@ Friend Class Axis2
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		axis = SelectAxis.SelectedIndex + 1
-		Dim a, b As Object
-		MSTEP3_BACK_HOME(0, axis, a, b)
+		MSTEP3_BACK_HOME(0, axis, cp1.Home_speed, cp1.Search_speed)
 		Me.Close()
 	End Sub
 	
