@@ -41,6 +41,7 @@ Friend Class DoDialog
 		
 		' Port 0 is written only here, before closing, so Cancel leaves the outputs unchanged.
 		MSTEP3_DO(0, out_data)
+		cp1.Op = out_data
 		
 		Me.Close()
 		
@@ -56,7 +57,7 @@ Friend Class DoDialog
 	''' </summary>
 	Private Sub DoDialog_Activated(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
 
-		Dim in_data As Object
+		Dim in_data As Object = cp1.Op
 		
 		Do1(1).CheckState = Bool2No(checkH(CByte(in_data), 1))
 		Do1(2).CheckState = Bool2No(checkH(CByte(in_data), 2))
