@@ -32,14 +32,10 @@ Option Explicit On
 		Me.Label1 = New System.Windows.Forms.Label
 		Me.SuspendLayout()
 		Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
-		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
 		Me.Text = "Axis1(Stop)"
 		Me.ClientSize = New System.Drawing.Size(262, 94)
 		Me.Location = New System.Drawing.Point(448, 235)
 		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-		Me.MaximizeBox = False
-		Me.MinimizeBox = False
-		Me.ShowInTaskbar = False
 		Me.Name = "Axis1"
 		Me.Label1.Text = "Select Axis to Stop:"
 		Me.Label1.Size = New System.Drawing.Size(137, 17)
