@@ -8,7 +8,7 @@ Partial Friend Class MSERVO
         ' all three axes report stopped. VB's Or evaluates every operand, so all three axes
         ' are queried even when the first one is already moving.
         If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
-            MsgBox("Motor''s rotating, can''t execute this command")
+            MsgBox("Motor's rotating, can't execute this command")
         Else
             Axis2.Show()
         End If
@@ -16,7 +16,7 @@ Partial Friend Class MSERVO
 
     Private Sub BackHome01_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BackHome01.Click
         If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
-            MsgBox("Motor''s rotating, can''t execute this command")
+            MsgBox("Motor's rotating, can't execute this command")
         Else
             Axis201.Show()
         End If
@@ -111,7 +111,7 @@ Partial Friend Class MSERVO
 
     Private Sub INTP_Xyz_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles INTP_Xyz.Click
         If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
-            MsgBox("Motor''s rotating, can''t execute this command")
+            MsgBox("Motor's rotating, can't execute this command")
         Else
             INTPxyzDialog.Show()
         End If
@@ -119,7 +119,7 @@ Partial Friend Class MSERVO
 
     Private Sub IntpArc_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntpArc.Click
         If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
-            MsgBox("Motor''s rotating, can''t execute this command")
+            MsgBox("Motor's rotating, can't execute this command")
         Else
             IntpArcDialog.Show()
         End If
@@ -127,7 +127,7 @@ Partial Friend Class MSERVO
 
     Private Sub IntpCircle_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntpCircle.Click
         If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
-            MsgBox("Motor''s rotating, can''t execute this command")
+            MsgBox("Motor's rotating, can't execute this command")
         Else
             IntpCircleDialog.Show()
         End If
@@ -135,7 +135,7 @@ Partial Friend Class MSERVO
 
     Private Sub IntpLine_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntpLine.Click
         If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
-            MsgBox("Motor''s rotating, can''t execute this command")
+            MsgBox("Motor's rotating, can't execute this command")
         Else
             IntpLineDialog.Show()
         End If
@@ -143,7 +143,7 @@ Partial Friend Class MSERVO
 
     Private Sub IntpPulse_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntpPulse.Click
         If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
-            MsgBox("Motor''s rotating, can''t execute this command")
+            MsgBox("Motor's rotating, can't execute this command")
         Else
             IntpPulseDialog.Show()
         End If
@@ -167,7 +167,7 @@ Partial Friend Class MSERVO
 
     Private Sub PulseMove_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PulseMove.Click
         If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
-            MsgBox("Motor''s rotating, can''t execute this command")
+            MsgBox("Motor's rotating, can't execute this command")
         Else
             AxisPulse.Show()
         End If
@@ -341,7 +341,7 @@ Partial Friend Class MSERVO
 
     Private Sub UDTEST_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UDTEST.Click
         If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
-            MsgBox("Motor''s rotating, can''t execute this command")
+            MsgBox("Motor's rotating, can't execute this command")
         Else
             ' Wait for any earlier interpolation to finish before the first segment is issued.
             ' DoEvents keeps Timer1 and the other buttons live while the test runs, so their

@@ -95,7 +95,7 @@ Friend Module Program
         Dim texts = From field In shown.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
                     Where field.FieldType Is GetType(String)
                     Select CStr(field.GetValue(shown))
-        Dim refused As Boolean = texts.Any(Function(s) s IsNot Nothing AndAlso s.Contains("rotating, can"))
+        Dim refused As Boolean = texts.Any(Function(s) s IsNot Nothing AndAlso s = "Motor's rotating, can't execute this command")
         OnUi(Sub() shown.Close())
         WaitFor(Function() Application.OpenForms.Count = 1)
         Return refused
