@@ -48,6 +48,12 @@ static void move_plane(int plane, int first, int second)
     move(plane == 1 ? 2 : 3, second);
 }
 
+static void set_running(int axis, int on)
+{
+    if (axis >= 1 && axis <= 3)
+        running[axis] = on;
+}
+
 static void stop_all(void)
 {
     running[1] = running[2] = running[3] = 0;
@@ -104,22 +110,19 @@ void MSTEP3_STOP_ALL(unsigned char cardNo)
 void MSTEP3_STOP(unsigned char cardNo, unsigned char axis)
 {
     logline("MSTEP3_STOP card=%d axis=%d", cardNo, axis);
-    if (axis >= 1 && axis <= 3)
-        running[axis] = 0;
+    set_running(axis, 0);
 }
 
 void MSTEP3_DEC_STOP(unsigned char cardNo, unsigned char axis)
 {
     logline("MSTEP3_DEC_STOP card=%d axis=%d", cardNo, axis);
-    if (axis >= 1 && axis <= 3)
-        running[axis] = 0;
+    set_running(axis, 0);
 }
 
 void MSTEP3_CONSTANT_SPEED(unsigned char cardNo, unsigned char axis, unsigned char dir, int move_speed)
 {
     logline("MSTEP3_CONSTANT_SPEED card=%d axis=%d dir=%d move_speed=%d", cardNo, axis, dir, move_speed);
-    if (axis >= 1 && axis <= 3)
-        running[axis] = 1;
+    set_running(axis, 1);
 }
 
 unsigned char MSTEP3_IS_X_STOP(unsigned char cardNo) { return !running[1]; }
