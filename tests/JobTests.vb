@@ -1,6 +1,3 @@
-Imports System.Drawing
-Imports System.Linq
-Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>One test a job, driving the program as a user does.</summary>

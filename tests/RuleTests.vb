@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>The rules that the jobs rest on.</summary>

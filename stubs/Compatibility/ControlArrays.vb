@@ -1,9 +1,6 @@
 ' Stand-in for the VB6 compatibility library's control arrays (Microsoft.VisualBasic.Compatibility),
 ' which no registry serves here. Only what the forms call: New(container), SetIndex, the default
 ' indexed property, and ISupportInitialize's BeginInit and EndInit.
-Imports System.Collections.Generic
-Imports System.ComponentModel
-Imports System.Windows.Forms
 
 Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 
