@@ -6,7 +6,9 @@
 #include <stdio.h>
 #include <stdlib.h>
 
-static int command[4], position[4]; /* index 1 = X, 2 = Y, 3 = Z */
+/* The command counters, index 1 = X, 2 = Y, 3 = Z. Each move completes at once, so the position
+   counters read the same. */
+static int command[4];
 static int running[4];
 static unsigned char out_byte;
 
@@ -30,7 +32,6 @@ static void move(int axis, int pulses)
     if (axis < 1 || axis > 3)
         return;
     command[axis] += pulses;
-    position[axis] = command[axis];
 }
 
 static void set_axis(int axis, int value)
@@ -38,7 +39,6 @@ static void set_axis(int axis, int value)
     if (axis < 1 || axis > 3)
         return;
     command[axis] = value;
-    position[axis] = value;
 }
 
 /* The two axes of a plane: 1 = X and Y, 2 = X and Z, 3 = Y and Z. */
@@ -213,8 +213,8 @@ unsigned char MSTEP3_GET_P1(unsigned char cardNo) { return 0x0E; }
 void MSTEP3_GET_CARD(unsigned char cardNo) {}
 
 int MSTEP3_GET_XC(unsigned char cardNo) { return command[1]; }
-int MSTEP3_GET_XP(unsigned char cardNo) { return position[1]; }
+int MSTEP3_GET_XP(unsigned char cardNo) { return command[1]; }
 int MSTEP3_GET_YC(unsigned char cardNo) { return command[2]; }
-int MSTEP3_GET_YP(unsigned char cardNo) { return position[2]; }
+int MSTEP3_GET_YP(unsigned char cardNo) { return command[2]; }
 int MSTEP3_GET_ZC(unsigned char cardNo) { return command[3]; }
-int MSTEP3_GET_ZP(unsigned char cardNo) { return position[3]; }
+int MSTEP3_GET_ZP(unsigned char cardNo) { return command[3]; }
