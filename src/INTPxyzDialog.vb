@@ -3,6 +3,8 @@ Option Explicit On
 Friend Class INTPxyzDialog
     Inherits System.Windows.Forms.Form
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        ' Setting stays off until the dialog closes, so a second click can't start another move.
+        Command1.Enabled = False
         ' Val reads only the leading number, so empty or non-numeric text gives 0. A value outside
         ' Integer range throws when assigned.
         speed = Val(eSpeed.Text)

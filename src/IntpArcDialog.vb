@@ -5,6 +5,8 @@ Friend Class IntpArcDialog
 	Inherits System.Windows.Forms.Form
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+		' Setting stays off until the dialog closes, so a second click can't start another move.
+		Command1.Enabled = False
 		x = Val(eXPoint.Text)
 		y = Val(eYPoint.Text)
 		Radius = Val(eRadius.Text)

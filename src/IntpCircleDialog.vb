@@ -5,6 +5,8 @@ Friend Class IntpCircleDialog
 	
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+		' Setting stays off until the dialog closes, so a second click can't start another move.
+		Command1.Enabled = False
 		' Val gives 0 for non-numeric text.
 		x = Val(eXCenter.Text)
 		y = Val(eYCenter.Text)

@@ -4,6 +4,8 @@ Partial Friend Class IntpLineDialog
 	Inherits System.Windows.Forms.Form
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 
+		' Setting stays off until the dialog closes, so a second click can't start another move.
+		Command1.Enabled = False
 		x = Val(eXPulse.Text)
 		y = Val(eYPulse.Text)
 		speed = Val(eSpeed.Text)
