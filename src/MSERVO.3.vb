@@ -411,28 +411,36 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub Uparameter_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Uparameter.Click
-        ' The new address is only stored in cp1. The card is not registered again here, and
-        ' every card call in this form passes card number 0.
-        cp1.Address = CInt(Val(pAddress.Text))
-        ' Val returns 0 for text that does not start with a number. CByte throws an
-        ' OverflowException outside 0 to 255, and CInt rounds halves to even, so "300" fails
-        ' here and "2.5" becomes 2.
-        cp1.DDA = CByte(Val(pDDA.Text))
-        cp1.AD = CByte(Val(pAD.Text))
-        cp1.LSP = CInt(Val(pLSP.Text))
-        cp1.HSP = CInt(Val(pHSP.Text))
-        cp1.Home_speed = CByte(Val(pHomeSpd.Text)) 'set BACK home search speed
-        cp1.Search_speed = CByte(Val(pSearchSpd.Text)) 'the speed after turn home-in
-        cp1.Arc_speed = CInt(Val(pArcSpd.Text))
+        ' A value that does not fit leaves cp1 as the card has it, and nothing is sent.
+        Dim kept As MSTEP32.CardParameters = cp1
+        Try
+            ' The new address is only stored in cp1. The card is not registered again here, and
+            ' every card call in this form passes card number 0.
+            cp1.Address = CInt(Val(pAddress.Text))
+            ' Val returns 0 for text that does not start with a number. CByte throws an
+            ' OverflowException outside 0 to 255, and CInt rounds halves to even, so "300" is
+            ' refused and "2.5" becomes 2.
+            cp1.DDA = CByte(Val(pDDA.Text))
+            cp1.AD = CByte(Val(pAD.Text))
+            cp1.LSP = CInt(Val(pLSP.Text))
+            cp1.HSP = CInt(Val(pHSP.Text))
+            cp1.Home_speed = CByte(Val(pHomeSpd.Text)) 'set BACK home search speed
+            cp1.Search_speed = CByte(Val(pSearchSpd.Text)) 'the speed after turn home-in
+            cp1.Arc_speed = CInt(Val(pArcSpd.Text))
 
-        ' CByte throws an OverflowException when a combo has no selection, because
-        ' SelectedIndex is then -1.
-        cp1.X_dir = CByte(pXdir.SelectedIndex)
-        cp1.Y_dir = CByte(pYdir.SelectedIndex)
-        cp1.Z_dir = CByte(pZdir.SelectedIndex)
-        cp1.X_son = CByte(pXson.SelectedIndex)
-        cp1.Y_son = CByte(pYson.SelectedIndex)
-        cp1.Z_son = CByte(pZson.SelectedIndex)
+            ' CByte throws an OverflowException when a combo has no selection, because
+            ' SelectedIndex is then -1.
+            cp1.X_dir = CByte(pXdir.SelectedIndex)
+            cp1.Y_dir = CByte(pYdir.SelectedIndex)
+            cp1.Z_dir = CByte(pZdir.SelectedIndex)
+            cp1.X_son = CByte(pXson.SelectedIndex)
+            cp1.Y_son = CByte(pYson.SelectedIndex)
+            cp1.Z_son = CByte(pZson.SelectedIndex)
+        Catch ex As OverflowException
+            cp1 = kept
+            MsgBox("Value out of range, parameters not updated")
+            Exit Sub
+        End Try
 
         Call set_parameter()
     End Sub

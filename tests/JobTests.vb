@@ -49,7 +49,6 @@ Public Class JobTests
         Dim w As MSERVO = Window()
         OnUi(Sub()
                  w.pZmode.SelectedIndex = 4
-                 w.pDDA.Text = "20"
                  w.pAD.Text = "3"
                  w.pLSP.Text = "7"
                  w.pHSP.Text = "300"
@@ -62,7 +61,15 @@ Public Class JobTests
                  w.pZson.SelectedIndex = 0
              End Sub)
         WaitFor(Function() w.ZencMode.Text = "DIR/PULSE")
+        ' A byte-sized value over 255 is refused, and neither cp1 nor the card changes.
+        Dim dda As Byte = Read(Function() cp1.DDA)
+        OnUi(Sub() w.pDDA.Text = "300")
         Dim mark As Long = LogMark()
+        Assert.True(Refuses(Function(m) m.Uparameter, "Value out of range, parameters not updated"))
+        Assert.Empty(LogSince(mark))
+        Assert.Equal(dda, Read(Function() cp1.DDA))
+        OnUi(Sub() w.pDDA.Text = "20")
+        mark = LogMark()
         OnUi(Sub() w.Uparameter.PerformClick())
         Dim sent As String() = LogSince(mark)
         Assert.Contains("MSTEP3_SET_CONTROL_MODE card=0 X_mode=" & Read(Function() cp1.X_mode) & " Y_mode=" & Read(Function() cp1.Y_mode) & " Z_mode=109", sent)
@@ -239,6 +246,8 @@ Public Class JobTests
                  d.eYPulse.Text = "2500"
                  d.eZPulse.Text = "-3500"
                  d.eSpeed.Text = "400"
+                 ' A second click, while the first waits for the move to end, sends nothing.
+                 d.BeginInvoke(New Action(Sub() d.Command1.PerformClick()))
                  d.Command1.PerformClick()
              End Sub)
         Assert.Equal({"MSTEP3_INTP_XYZ02 card=0 x=-1500 y=2500 z=-3500 speed=400 acc_mode=0"}, LogSince(mark))

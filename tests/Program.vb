@@ -77,10 +77,10 @@ Friend Module Program
     End Function
 
     ''' <summary>
-    ''' Clicks a guarded button. True when the program answers with its "rotating" message box,
-    ''' which is then closed; a dialog that opens instead is closed too.
+    ''' Clicks a guarded button. True when the program answers with the message box, by default its
+    ''' "rotating" one, which is then closed; a dialog that opens instead is closed too.
     ''' </summary>
-    Public Function Refuses(ByVal button As Func(Of MSERVO, Button)) As Boolean
+    Public Function Refuses(ByVal button As Func(Of MSERVO, Button), Optional ByVal message As String = "Motor's rotating, can't execute this command") As Boolean
         Dim main As MSERVO = Window()
         marshal.BeginInvoke(New Action(Sub() button(main).PerformClick()))
         Dim shown As Form = Nothing
@@ -92,7 +92,7 @@ Friend Module Program
         Dim texts = From field In shown.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic)
                     Where field.FieldType Is GetType(String)
                     Select CStr(field.GetValue(shown))
-        Dim refused As Boolean = texts.Any(Function(s) s IsNot Nothing AndAlso s = "Motor's rotating, can't execute this command")
+        Dim refused As Boolean = texts.Any(Function(s) s IsNot Nothing AndAlso s = message)
         OnUi(Sub() shown.Close())
         WaitFor(Function() Application.OpenForms.Count = 1)
         Return refused
