@@ -47,6 +47,7 @@ Option Explicit On
 		Me.SelectAxis.Items.AddRange(New Object(){"X axis", "Y axis", "Z axis"})
 		Me.SelectAxis.TabIndex = 0
 		Me.SelectAxis.Text = "Combo1"
+		Me.SelectAxis.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.SelectAxis.Name = "SelectAxis"
 		Me.Command1.Text = "Setting"
 		Me.Command1.Size = New System.Drawing.Size(97, 25)

@@ -67,7 +67,7 @@ Option Explicit On
 		Me.SelectAxis.Cursor = System.Windows.Forms.Cursors.Default
 		Me.SelectAxis.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.SelectAxis.Sorted = False
-		Me.SelectAxis.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+		Me.SelectAxis.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.SelectAxis.TabStop = True
 		Me.SelectAxis.Visible = True
 		Me.SelectAxis.Name = "SelectAxis"

@@ -97,7 +97,7 @@ Option Explicit On
 		Me.SelectDir.Cursor = System.Windows.Forms.Cursors.Default
 		Me.SelectDir.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.SelectDir.Sorted = False
-		Me.SelectDir.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+		Me.SelectDir.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.SelectDir.TabStop = True
 		Me.SelectDir.Visible = True
 		Me.SelectDir.Name = "SelectDir"
@@ -114,7 +114,7 @@ Option Explicit On
 		Me.SelectAxis.Cursor = System.Windows.Forms.Cursors.Default
 		Me.SelectAxis.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.SelectAxis.Sorted = False
-		Me.SelectAxis.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+		Me.SelectAxis.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
 		Me.SelectAxis.TabStop = True
 		Me.SelectAxis.Visible = True
 		Me.SelectAxis.Name = "SelectAxis"

@@ -75,7 +75,7 @@ Option Explicit On
         Me.SelectPlane.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SelectPlane.Sorted = False
         Me.SelectPlane.Size = New System.Drawing.Size(89, 20)
-        Me.SelectPlane.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.SelectPlane.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.SelectPlane.TabIndex = 12
         Me.SelectPlane.TabStop = True
         Me.SelectPlane.Text = "Combo1"
@@ -152,7 +152,7 @@ Option Explicit On
         Me.SelectDir.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SelectDir.Sorted = False
         Me.SelectDir.Size = New System.Drawing.Size(89, 20)
-        Me.SelectDir.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.SelectDir.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.SelectDir.TabIndex = 6
         Me.SelectDir.TabStop = True
         Me.SelectDir.Text = "Combo1"

@@ -91,7 +91,7 @@ Option Explicit On
         Me.SelectPlane.Cursor = System.Windows.Forms.Cursors.Default
         Me.SelectPlane.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SelectPlane.Sorted = False
-        Me.SelectPlane.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.SelectPlane.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.SelectPlane.TabStop = True
         Me.SelectPlane.Visible = True
         Me.SelectPlane.Name = "SelectPlane"
@@ -143,7 +143,7 @@ Option Explicit On
         Me.SelectDir.Cursor = System.Windows.Forms.Cursors.Default
         Me.SelectDir.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.SelectDir.Sorted = False
-        Me.SelectDir.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDown
+        Me.SelectDir.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.SelectDir.TabStop = True
         Me.SelectDir.Visible = True
         Me.SelectDir.Name = "SelectDir"
