@@ -104,7 +104,9 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub MSERVO_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' The card is reset while the library is still open, and MSTEP3_END comes last.
+        ' The card is reset while the library is still open, and MSTEP3_END comes last. With no
+        ' card, Load has already ended the library.
+        If cp1.Exist = 0 Then Exit Sub
         Call MSTEP3_RESET_SYSTEM(0)
         Call MSTEP3_END()
     End Sub
@@ -193,11 +195,11 @@ Partial Friend Class MSERVO
         Timer1.Interval = 10
 
         '-read card status------'------
-        cp1.Ip = MSTEP3_DI(0)
-        cp1.Msc = MSTEP3_MSC(0)
-        ' The card, limit, P1 and position readings are only fetched when registration found a
-        ' card. Otherwise those cp1 fields keep their previous values.
+        ' The card is only read when registration found a card, as Load ends the library
+        ' otherwise. The cp1 fields then keep their previous values.
         If cp1.Exist = 1 Then
+            cp1.Ip = MSTEP3_DI(0)
+            cp1.Msc = MSTEP3_MSC(0)
             Call MSTEP3_GET_CARD(0)
             cp1.Ls = MSTEP3_GET_LIMIT(0)
             cp1.P1 = MSTEP3_GET_P1(0)
