@@ -13,7 +13,7 @@ Friend Class Axis2
 		Me.Close()
 	End Sub
 	
-	Private Sub Axis2_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub Axis2_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		SelectAxis.SelectedIndex = axis - 1
 	End Sub
 End Class

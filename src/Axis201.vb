@@ -13,7 +13,7 @@ Friend Class Axis201
 		Me.Close()
 	End Sub
 	
-	Private Sub Axis201_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub Axis201_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		SelectAxis.SelectedIndex = axis - 1
 	End Sub
 End Class

@@ -18,7 +18,7 @@ Friend Class AxisPulse
         Me.Close()
 	End Sub
 	
-	Private Sub AxisPulse_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub AxisPulse_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ' axis is 1-based here; 0 clears the selection, and values above 3 or below 0 throw.
         SelectAxis.SelectedIndex = axis - 1
         ePulse.Text = Str(Pulse)

@@ -21,7 +21,7 @@ Partial Friend Class CspDialog
         Me.Close()
     End Sub
 
-    Private Sub CspDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+    Private Sub CspDialog_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 
         SelectAxis.SelectedIndex = axis - 1

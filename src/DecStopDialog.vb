@@ -16,7 +16,7 @@ Partial Friend Class DecStopDialog
           Me.Close()
     End Sub
 
-    Private Sub DecStopDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+    Private Sub DecStopDialog_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 
         ' Both dialogs share the module-level axis, so this shows the last axis picked in either;

@@ -52,10 +52,10 @@ Friend Class DoDialog
 	End Sub
 
 	''' <summary>
-	''' Runs on every activation, so earlier ticks are overwritten. Keep these masks matched to the
-	''' weights in Command1_Click.
+	''' Ticks the lines that are on as the dialog opens. Keep these masks matched to the weights in
+	''' Command1_Click.
 	''' </summary>
-	Private Sub DoDialog_Activated(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub DoDialog_Load(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
 		Dim in_data As Object = cp1.Op
 		

@@ -24,7 +24,7 @@ Friend Class INTPxyzDialog
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
         Me.Close()
     End Sub
-    Private Sub INTPxyzDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+    Private Sub INTPxyzDialog_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ' Str puts a space before non-negative numbers, e.g. 150 becomes " 150". Val skips that
         ' space when the text is read back.
         eXPulse.Text = Str(XPulse)

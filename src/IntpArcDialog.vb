@@ -12,7 +12,7 @@ Friend Class IntpArcDialog
 		Radius = Val(eRadius.Text)
 		direction = SelectDir.SelectedIndex
 		speed = Val(eSpeed.Text)
-		' Plane is kept 1-based, so Activated subtracts 1 to restore the index.
+		' Plane is kept 1-based, so Load subtracts 1 to restore the index.
 		plane = SelectPlane.SelectedIndex + 1
 		
 		MSTEP3_INTP_ARC02(0, plane, x, y, Radius, direction, speed, 0)
@@ -29,9 +29,9 @@ Friend Class IntpArcDialog
 	
 	
 	''' <summary>
-	''' Runs on every activation and refills the fields from the stored values.
+	''' Fills the fields from the stored values as the dialog opens.
 	''' </summary>
-	Private Sub IntpArcDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub IntpArcDialog_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		eXPoint.Text = Str(x)
 		eYPoint.Text = Str(y)
 		eRadius.Text = Str(Radius)

@@ -12,7 +12,7 @@ Friend Class IntpCircleDialog
 		y = Val(eYCenter.Text)
 		direction = SelectDir.SelectedIndex
 		speed = Val(eSpeed.Text)
-		' Plane is stored one-based: index 0 (X-Y Plane) becomes 1, and Activated subtracts one
+		' Plane is stored one-based: index 0 (X-Y Plane) becomes 1, and Load subtracts one
 		' back.
 		plane = SelectPlane.SelectedIndex + 1
 		
@@ -32,7 +32,7 @@ Friend Class IntpCircleDialog
 	End Sub
 	
 	
-	Private Sub IntpCircleDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub IntpCircleDialog_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		eXCenter.Text = Str(x)
 		eYCenter.Text = Str(y)
 		SelectDir.SelectedIndex = direction

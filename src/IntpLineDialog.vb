@@ -28,7 +28,7 @@ Partial Friend Class IntpLineDialog
 	End Sub
 	
 
-	Private Sub IntpLineDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub IntpLineDialog_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		
 		eXPulse.Text = Str(x)
 		eYPulse.Text = Str(y)

@@ -15,9 +15,9 @@ Friend Class IntpPulseDialog
     End Sub
 
     ''' <summary>
-    ''' Runs on every activation, replacing any unsaved edits with the stored values.
+    ''' Fills the fields from the stored values as the dialog opens.
     ''' </summary>
-    Private Sub IntpPulseDialog_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+    Private Sub IntpPulseDialog_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         eXPulse.Text = Str(XPulse)
         eYPulse.Text = Str(YPulse)
         eZPulse.Text = Str(ZPulse)

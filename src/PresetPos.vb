@@ -15,7 +15,7 @@ Friend Class PresetPos
 		Me.Close()
 	End Sub
 	
-	Private Sub PresetPos_Activated(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Activated
+	Private Sub PresetPos_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		'操作する軸を選択
         SelectAxis.SelectedIndex = axis - 1
         eValue.Text = Str(long_value)

@@ -57,22 +57,13 @@ Friend Module Program
         WaitFor(Function() Window().XC.Text <> "Text1")
     End Sub
 
-    ''' <summary>Clicks a main-window button and gives back the dialog that it opens, once its Activated handler has run.</summary>
+    ''' <summary>Clicks a main-window button and gives back the dialog that it opens, filled by its Load handler.</summary>
     Public Function Open(Of T As Form)(ByVal dialog As Func(Of Global.Project1.My.MyProject.MyForms, T), ByVal button As Func(Of MSERVO, Button)) As T
-        Dim activated As Boolean
         Dim shown As T = Read(Function()
-                                  Dim f As T = dialog(Global.Project1.My.MyProject.Forms)
-                                  AddHandler f.Activated, Sub() activated = True
                                   button(Window()).PerformClick()
-                                  Return f
+                                  Return dialog(Global.Project1.My.MyProject.Forms)
                               End Function)
-        WaitFor(Function() activated, 2)
-        If Not activated Then
-            ' Openbox gives no focus to a dialog kept off the taskbar (Axis201): a user clicks it.
-            OnUi(Sub() shown.Activate())
-            WaitFor(Function() activated)
-        End If
-        Assert.True(activated, GetType(T).Name & " did not open")
+        Assert.True(Read(Function() shown.Visible), GetType(T).Name & " did not open")
         Return shown
     End Function
 
