@@ -10,7 +10,6 @@
    counters read the same. */
 static int command[4];
 static int running[4];
-static unsigned char out_byte;
 
 static void logline(const char *format, ...)
 {
@@ -201,7 +200,6 @@ void MSTEP3_BACK_HOME01(unsigned char cardNo, unsigned char axis, unsigned char 
 void MSTEP3_DO(unsigned char cardNo, unsigned char ivalue)
 {
     logline("MSTEP3_DO card=%d value=%d", cardNo, ivalue);
-    out_byte = ivalue;
 }
 
 /* Inputs are active low: with no input active every bit reads 1. */
