@@ -43,7 +43,7 @@ Partial Friend Class MSERVO
     Public WithEvents BackHome As System.Windows.Forms.Button
     Public WithEvents ResetSystem As System.Windows.Forms.Button
     Public WithEvents StopAll As System.Windows.Forms.Button
-    Public WithEvents Stop_Renamed As System.Windows.Forms.Button
+    Public WithEvents StopAxis As System.Windows.Forms.Button
     ''' <summary>
     ''' These labels are public fields, so code outside the form can change their text directly.
     ''' Renaming one breaks that code as well as the designer code that builds the form.

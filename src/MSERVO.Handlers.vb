@@ -181,7 +181,7 @@ Partial Friend Class MSERVO
         Call set_parameter()
     End Sub
 
-    Private Sub Stop_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Stop_Renamed.Click
+    Private Sub StopAxis_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles StopAxis.Click
         Axis1.Show()
     End Sub
 

@@ -59,7 +59,7 @@ Partial Class MSERVO
 		Me.BackHome = New System.Windows.Forms.Button
 		Me.ResetSystem = New System.Windows.Forms.Button
 		Me.StopAll = New System.Windows.Forms.Button
-		Me.Stop_Renamed = New System.Windows.Forms.Button
+		Me.StopAxis = New System.Windows.Forms.Button
 		Me._Label7_20 = New System.Windows.Forms.Label
 		Me._Label7_19 = New System.Windows.Forms.Label
 		Me._Label7_18 = New System.Windows.Forms.Label
@@ -1088,19 +1088,19 @@ Partial Class MSERVO
 		StopAll.RightToLeft = System.Windows.Forms.RightToLeft.No
 		StopAll.TabStop = True
 		StopAll.Name = "StopAll"
-		Stop_Renamed.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Stop_Renamed.Text = "MSTEP3_STOP"
-		Stop_Renamed.Size = New System.Drawing.Size(161, 20)
-		Stop_Renamed.Location = New System.Drawing.Point(240, 0)
-		Stop_Renamed.TabIndex = 36
-		Stop_Renamed.BackColor = System.Drawing.SystemColors.Control
-		Stop_Renamed.CausesValidation = True
-		Stop_Renamed.Enabled = True
-		Stop_Renamed.ForeColor = System.Drawing.SystemColors.ControlText
-		Stop_Renamed.Cursor = System.Windows.Forms.Cursors.Default
-		Stop_Renamed.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Stop_Renamed.TabStop = True
-		Stop_Renamed.Name = "Stop_Renamed"
+		StopAxis.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+		StopAxis.Text = "MSTEP3_STOP"
+		StopAxis.Size = New System.Drawing.Size(161, 20)
+		StopAxis.Location = New System.Drawing.Point(240, 0)
+		StopAxis.TabIndex = 36
+		StopAxis.BackColor = System.Drawing.SystemColors.Control
+		StopAxis.CausesValidation = True
+		StopAxis.Enabled = True
+		StopAxis.ForeColor = System.Drawing.SystemColors.ControlText
+		StopAxis.Cursor = System.Windows.Forms.Cursors.Default
+		StopAxis.RightToLeft = System.Windows.Forms.RightToLeft.No
+		StopAxis.TabStop = True
+		StopAxis.Name = "StopAxis"
 		_Label7_20.BackColor = System.Drawing.Color.FromArgb(0, 192, 192)
 		_Label7_20.Text = "Z axis"
 		_Label7_20.ForeColor = System.Drawing.Color.Blue
@@ -2250,7 +2250,7 @@ Partial Class MSERVO
 		Me.Controls.Add(BackHome)
 		Me.Controls.Add(ResetSystem)
 		Me.Controls.Add(StopAll)
-		Me.Controls.Add(Stop_Renamed)
+		Me.Controls.Add(StopAxis)
 		Me.Controls.Add(_Label7_20)
 		Me.Controls.Add(_Label7_19)
 		Me.Controls.Add(_Label7_18)

@@ -82,7 +82,7 @@ Public Class JobTests
     Public Sub StopHaltsTheChosenAxisOnly()
         RunConstantSpeed(2, 0, 100)
         RunConstantSpeed(3, 0, 100)
-        Dim d = Open(Function(f) f.Axis1, Function(m) m.Stop_Renamed)
+        Dim d = Open(Function(f) f.Axis1, Function(m) m.StopAxis)
         Dim mark As Long = LogMark()
         OnUi(Sub()
                  d.SelectAxis.SelectedIndex = 1
@@ -90,7 +90,7 @@ Public Class JobTests
              End Sub)
         Assert.Equal({"MSTEP3_STOP card=0 axis=2"}, LogSince(mark))
         Assert.True(Refuses(Function(m) m.PulseMove))
-        d = Open(Function(f) f.Axis1, Function(m) m.Stop_Renamed)
+        d = Open(Function(f) f.Axis1, Function(m) m.StopAxis)
         Assert.Equal(1, Read(Function() d.SelectAxis.SelectedIndex))
         OnUi(Sub()
                  d.SelectAxis.SelectedIndex = 2
