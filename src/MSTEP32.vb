@@ -26,7 +26,7 @@ Module mstep32
 	Public Const BW As Short = 1
 	
 	''' <summary>
-	''' These are the values for dir_Renamed in MSTEP3_CONSTANT_SPEED and the circle and arc calls.
+	''' These are the values for dir in MSTEP3_CONSTANT_SPEED and the circle and arc calls.
 	''' They equal FW and BW numerically, but belong to different arguments.
 	''' </summary>
 	Public Const CW As Short = 0
@@ -292,7 +292,7 @@ Module mstep32
 	' NOTE: Different speed will be produced according to the DDA_cycle value
 	' of MSTEP3_SET_VAR(). If it was set differently, the results of speed will also
 	' be different.
-	Declare Sub MSTEP3_CONSTANT_SPEED Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal axis As Byte, ByVal dir_Renamed As Byte, ByVal move_speed As Integer)
+	Declare Sub MSTEP3_CONSTANT_SPEED Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal axis As Byte, ByVal dir As Byte, ByVal move_speed As Integer)
 	
 	'----------------------------------------------------------
 	' MSTEP3_INTP_XYZ :This function will move all axis to the dedicate
@@ -313,16 +313,16 @@ Module mstep32
 	Declare Sub MSTEP3_INTP_LINE Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal x As Integer, ByVal y As Integer, ByVal speed As Integer)
 	
 	' The reduced function of MSTEP3_INTP_ARC().
-	Declare Sub MSTEP3_INTP_CIRCLE01 Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal plane As Byte, ByVal x As Integer, ByVal y As Integer, ByVal dir_Renamed As Byte, ByVal speed As Integer)
+	Declare Sub MSTEP3_INTP_CIRCLE01 Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal plane As Byte, ByVal x As Integer, ByVal y As Integer, ByVal dir As Byte, ByVal speed As Integer)
 	
 	' The reduced function of MSTEP3_INTP_CIRCLE01().
-	Declare Sub MSTEP3_INTP_CIRCLE Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal x As Integer, ByVal y As Integer, ByVal dir_Renamed As Byte, ByVal speed As Integer)
+	Declare Sub MSTEP3_INTP_CIRCLE Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal x As Integer, ByVal y As Integer, ByVal dir As Byte, ByVal speed As Integer)
 	
 	' The reduced function of MSTEP3_INTP_ACR().
-	Declare Sub MSTEP3_INTP_ARC01 Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal plane As Byte, ByVal x As Integer, ByVal y As Integer, ByVal R As Integer, ByVal dir_Renamed As Byte, ByVal speed As Integer)
+	Declare Sub MSTEP3_INTP_ARC01 Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal plane As Byte, ByVal x As Integer, ByVal y As Integer, ByVal R As Integer, ByVal dir As Byte, ByVal speed As Integer)
 	
 	' The reduced function of MSTEP3_INTP_ARC01().
-	Declare Sub MSTEP3_INTP_ARC Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal x As Integer, ByVal y As Integer, ByVal R As Integer, ByVal dir_Renamed As Byte, ByVal speed As Integer)
+	Declare Sub MSTEP3_INTP_ARC Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal x As Integer, ByVal y As Integer, ByVal R As Integer, ByVal dir As Byte, ByVal speed As Integer)
 	
 	'----------------------------------------------------------
 	' MSTEP3_INTP_XYZ02 :This function will move all axis to dedicated
@@ -369,7 +369,7 @@ Module mstep32
 	' YZ_plane: Y axis & Z axis
 	' x--> vector from current point to the center point on X axis.
 	' y--> vector from current point to the center point on Y axis.
-	' dir_RenamedP--> rotary direction.
+	' dir--> rotary direction.
 	' page FIT -20-
 	' CW: rotate CW
 	' CCW:rotate CCW
@@ -379,7 +379,7 @@ Module mstep32
 	' 0: T-curve
 	' 1: S-curve
 	' NOTE : start / end point must on the same axis and different point.
-	Declare Sub MSTEP3_INTP_CIRCLE02 Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal plane As Byte, ByVal x As Integer, ByVal y As Integer, ByVal dir_Renamed As Byte, ByVal speed As Integer, ByVal acc_mode As Byte)
+	Declare Sub MSTEP3_INTP_CIRCLE02 Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal plane As Byte, ByVal x As Integer, ByVal y As Integer, ByVal dir As Byte, ByVal speed As Integer, ByVal acc_mode As Byte)
 	
 	'----------------------------------------------------------
 	' MSTEP3_INTP_ARC02 :This function will move two axis under assigned
@@ -393,7 +393,7 @@ Module mstep32
 	' Y--> vector from current point to the center point on Y axis.
 	' R--> Radius of the arc,Positive arc angle > PI;
 	' Negative arc <= PI;
-	' dir_RenamedP--> rotary direction.
+	' dir--> rotary direction.
 	' page FIT -20-
 	' CW: rotate CW
 	' CCW:rotate CCW
@@ -403,7 +403,7 @@ Module mstep32
 	' 0: T-curve
 	' 1: S-curve
 	' NOTE : start / end point must on the same axis but different point.
-	Declare Sub MSTEP3_INTP_ARC02 Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal plane As Byte, ByVal x As Integer, ByVal y As Integer, ByVal R As Integer, ByVal dir_Renamed As Byte, ByVal speed As Integer, ByVal acc_mode As Byte)
+	Declare Sub MSTEP3_INTP_ARC02 Lib "Mstep32.DLL" (ByVal cardNo As Byte, ByVal plane As Byte, ByVal x As Integer, ByVal y As Integer, ByVal R As Integer, ByVal dir As Byte, ByVal speed As Integer, ByVal acc_mode As Byte)
 	
 	' This command immediately stop all axis group motion.
 	' After called, one MUST initial all system later.
