@@ -5,11 +5,11 @@ Partial Friend Class CspDialog
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         ' Axis numbers run 1 to 3 from combo index 0 to 2; with nothing selected, axis becomes 0.
-        Project1.Module1.axis = SelectAxis.SelectedIndex + 1
-        Project1.Module1.direction = SelectDir.SelectedIndex
+        axis = SelectAxis.SelectedIndex + 1
+        direction = SelectDir.SelectedIndex
 
         ' Val gives 0 for text that does not start with a number.
-        Project1.Module1.speed = Val(eSpeed.Text)
+        speed = Val(eSpeed.Text)
 
         MSTEP3_CONSTANT_SPEED(0, axis, direction, speed)
 

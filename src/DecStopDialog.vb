@@ -4,7 +4,7 @@ Partial Friend Class DecStopDialog
 	Inherits System.Windows.Forms.Form
 
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-        Project1.Module1.axis = SelectAxis.SelectedIndex + 1
+        axis = SelectAxis.SelectedIndex + 1
 
 
         MSTEP3_DEC_STOP(0, axis)

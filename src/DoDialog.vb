@@ -8,7 +8,7 @@ Friend Class DoDialog
 	''' </summary>
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		
-		Dim out_data As Object
+		Dim out_data As Integer
 		
 		out_data = 0
 		If Do1(1).CheckState = System.Windows.Forms.CheckState.Checked Then
@@ -57,15 +57,13 @@ Friend Class DoDialog
 	''' </summary>
 	Private Sub DoDialog_Load(ByVal eventSender As Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 
-		Dim in_data As Object = cp1.Op
-		
-		Do1(1).CheckState = Bool2No(checkH(CByte(in_data), 1))
-		Do1(2).CheckState = Bool2No(checkH(CByte(in_data), 2))
-		Do1(3).CheckState = Bool2No(checkH(CByte(in_data), 4))
-		Do1(4).CheckState = Bool2No(checkH(CByte(in_data), 8))
-		Do1(5).CheckState = Bool2No(checkH(CByte(in_data), 16))
-		Do1(6).CheckState = Bool2No(checkH(CByte(in_data), 32))
-		Do1(7).CheckState = Bool2No(checkH(CByte(in_data), 64))
+		Do1(1).CheckState = Bool2No(checkH(cp1.Op, 1))
+		Do1(2).CheckState = Bool2No(checkH(cp1.Op, 2))
+		Do1(3).CheckState = Bool2No(checkH(cp1.Op, 4))
+		Do1(4).CheckState = Bool2No(checkH(cp1.Op, 8))
+		Do1(5).CheckState = Bool2No(checkH(cp1.Op, 16))
+		Do1(6).CheckState = Bool2No(checkH(cp1.Op, 32))
+		Do1(7).CheckState = Bool2No(checkH(cp1.Op, 64))
 
 	End Sub
 End Class

@@ -9,9 +9,9 @@ Partial Friend Class IntpLineDialog
 		x = Val(eXPulse.Text)
 		y = Val(eYPulse.Text)
 		speed = Val(eSpeed.Text)
-		Plane = SelectPlane.SelectedIndex + 1
+		plane = SelectPlane.SelectedIndex + 1
 		
-		MSTEP3_INTP_LINE02(0, Plane, x, y, speed, 0)
+		MSTEP3_INTP_LINE02(0, plane, x, y, speed, 0)
 		
 		' Polls until the card reports zero, pumping messages so the dialog keeps repainting
 		' meanwhile.
@@ -34,9 +34,9 @@ Partial Friend Class IntpLineDialog
 		eYPulse.Text = Str(y)
 		eSpeed.Text = Str(speed)
 		
-		' Plane is stored one-based, so a Plane of 0 gives index -1, which leaves no plane
+		' Plane is stored one-based, so a plane of 0 gives index -1, which leaves no plane
 		' selected.
-		SelectPlane.SelectedIndex = Plane - 1
+		SelectPlane.SelectedIndex = plane - 1
 		
 	End Sub
 End Class

@@ -3,9 +3,9 @@ Friend Class IntpPulseDialog
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         ' Val gives 0 for empty or non-numeric text and reads only the leading number, so "12ab"
         ' becomes 12.
-        XPulse = CType(Val(eXPulse.Text), Integer)
-        YPulse = CType(Val(eYPulse.Text), Integer)
-        ZPulse = CType(Val(eZPulse.Text), Integer)
+        XPulse = Val(eXPulse.Text)
+        YPulse = Val(eYPulse.Text)
+        ZPulse = Val(eZPulse.Text)
         Call MSTEP3_INTP_PULSE(0, XPulse, YPulse, ZPulse)
         Me.Close()
     End Sub

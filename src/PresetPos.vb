@@ -6,7 +6,7 @@ Friend Class PresetPos
         ' Combo index is zero-based and axis numbers are one-based, so no selection gives axis 0.
         axis = SelectAxis.SelectedIndex + 1
 		' Val reads only the leading number, so "12mm" gives 12 and blank text gives 0.
-		long_value = CInt(Val(eValue.Text))
+		long_value = Val(eValue.Text)
         Call MSTEP3_PRESET_POSITION(0, axis, long_value)
 		Me.Close()
 	End Sub
