@@ -5,7 +5,7 @@ Friend Class Axis2
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		axis = SelectAxis.SelectedIndex + 1
-		MSTEP3_BACK_HOME(0, axis, cp1.Home_speed, cp1.Search_speed)
+		MSTEP3_BACK_HOME(CARD1, axis, cp1.Home_speed, cp1.Search_speed)
 		Me.Close()
 	End Sub
 	

@@ -5,7 +5,7 @@ Friend Class Axis201
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		axis = SelectAxis.SelectedIndex + 1
-		MSTEP3_BACK_HOME01(0, axis, cp1.Home_speed)
+		MSTEP3_BACK_HOME01(CARD1, axis, cp1.Home_speed)
 		Me.Close()
 	End Sub
 	

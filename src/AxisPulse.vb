@@ -8,7 +8,7 @@ Friend Class AxisPulse
         axis = SelectAxis.SelectedIndex + 1
         Pulse = Val(ePulse.Text)
         speed = Val(eSpeed.Text)
-        mstep32.MSTEP3_PULSE_MOVE(0, axis, Pulse, speed)
+        mstep32.MSTEP3_PULSE_MOVE(CARD1, axis, Pulse, speed)
         Me.Close()
 	End Sub
 	

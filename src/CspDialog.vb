@@ -11,7 +11,7 @@ Partial Friend Class CspDialog
         ' Val gives 0 for text that does not start with a number.
         speed = Val(eSpeed.Text)
 
-        MSTEP3_CONSTANT_SPEED(0, axis, direction, speed)
+        MSTEP3_CONSTANT_SPEED(CARD1, axis, direction, speed)
 
         Me.Close()
 

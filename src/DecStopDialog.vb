@@ -7,7 +7,7 @@ Partial Friend Class DecStopDialog
         axis = SelectAxis.SelectedIndex + 1
 
 
-        MSTEP3_DEC_STOP(0, axis)
+        MSTEP3_DEC_STOP(CARD1, axis)
 
         Me.Close()
     End Sub

@@ -40,7 +40,7 @@ Friend Class DoDialog
 		End If
 		
 		' Port 0 is written only here, before closing, so Cancel leaves the outputs unchanged.
-		MSTEP3_DO(0, out_data)
+		MSTEP3_DO(CARD1, out_data)
 		cp1.Op = out_data
 		
 		Me.Close()

@@ -11,7 +11,7 @@ Friend Class INTPxyzDialog
         XPulse = Val(eXPulse.Text)
         YPulse = Val(eYPulse.Text)
         ZPulse = Val(eZPulse.Text)
-        mstep32.MSTEP3_INTP_XYZ02(0, XPulse, YPulse, ZPulse, speed, 0)
+        mstep32.MSTEP3_INTP_XYZ02(CARD1, XPulse, YPulse, ZPulse, speed, 0)
 
         'Wait For stable
         Do

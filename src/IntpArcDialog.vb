@@ -15,7 +15,7 @@ Friend Class IntpArcDialog
 		' Plane is kept 1-based, so Load subtracts 1 to restore the index.
 		plane = SelectPlane.SelectedIndex + 1
 		
-		MSTEP3_INTP_ARC02(0, plane, x, y, Radius, direction, speed, 0)
+		MSTEP3_INTP_ARC02(CARD1, plane, x, y, Radius, direction, speed, 0)
 		' Polls until MSTEP3_INTP_STOP returns 0, while DoEvents keeps the form responsive.
 		Do 
 			Application.DoEvents()

@@ -16,7 +16,7 @@ Friend Class IntpCircleDialog
 		' back.
 		plane = SelectPlane.SelectedIndex + 1
 		
-		Call MSTEP3_INTP_CIRCLE02(0, plane, x, y, direction, speed, 0)
+		Call MSTEP3_INTP_CIRCLE02(CARD1, plane, x, y, direction, speed, 0)
 		
 		' DoEvents keeps the form responsive while polling until MSTEP3_INTP_STOP returns False.
 		Do

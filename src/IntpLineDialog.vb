@@ -11,7 +11,7 @@ Partial Friend Class IntpLineDialog
 		speed = Val(eSpeed.Text)
 		plane = SelectPlane.SelectedIndex + 1
 		
-		MSTEP3_INTP_LINE02(0, plane, x, y, speed, 0)
+		MSTEP3_INTP_LINE02(CARD1, plane, x, y, speed, 0)
 		
 		' Polls until the card reports zero, pumping messages so the dialog keeps repainting
 		' meanwhile.

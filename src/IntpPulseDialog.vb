@@ -6,7 +6,7 @@ Friend Class IntpPulseDialog
         XPulse = Val(eXPulse.Text)
         YPulse = Val(eYPulse.Text)
         ZPulse = Val(eZPulse.Text)
-        Call MSTEP3_INTP_PULSE(0, XPulse, YPulse, ZPulse)
+        Call MSTEP3_INTP_PULSE(CARD1, XPulse, YPulse, ZPulse)
         Me.Close()
     End Sub
 

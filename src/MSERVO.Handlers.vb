@@ -7,7 +7,7 @@ Partial Friend Class MSERVO
         ' MSTEP3_IS_*_STOP returns 0 while an axis is moving, so the dialog opens only when
         ' all three axes report stopped. VB's Or evaluates every operand, so all three axes
         ' are queried even when the first one is already moving.
-        If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
+        If (MSTEP3_IS_X_STOP(CARD1) = 0 Or MSTEP3_IS_Y_STOP(CARD1) = 0 Or MSTEP3_IS_Z_STOP(CARD1) = 0) Then
             MsgBox("Motor's rotating, can't execute this command")
         Else
             Axis2.Show()
@@ -15,7 +15,7 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub BackHome01_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles BackHome01.Click
-        If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
+        If (MSTEP3_IS_X_STOP(CARD1) = 0 Or MSTEP3_IS_Y_STOP(CARD1) = 0 Or MSTEP3_IS_Z_STOP(CARD1) = 0) Then
             MsgBox("Motor's rotating, can't execute this command")
         Else
             Axis201.Show()
@@ -44,18 +44,18 @@ Partial Friend Class MSERVO
         cp1.Search_speed = 2 'the speed after turn home-in
         cp1.Arc_speed = 50
         cp1.X_mode = &H4C
-        cp1.X_dir = 0
-        cp1.X_son = 1
+        cp1.X_dir = NORMAL_DIR
+        cp1.X_son = cON
         cp1.Y_mode = &H4C
-        cp1.Y_dir = 1
-        cp1.Y_son = 1
+        cp1.Y_dir = REVERSE_DIR
+        cp1.Y_son = cON
         cp1.Z_mode = &H4C
-        cp1.Z_dir = 0
-        cp1.Z_son = 1
+        cp1.Z_dir = NORMAL_DIR
+        cp1.Z_son = cON
         Call MSTEP3_INITIAL()
         ' A result of 0 means no card answered at this address. The library is then ended, and
         ' the parameter fields are left unfilled.
-        cp1.Exist = MSTEP3_REGISTRATION(0, cp1.Address)
+        cp1.Exist = MSTEP3_REGISTRATION(CARD1, cp1.Address)
         If cp1.Exist = 0 Then
             MsgBox("There no PISO-PS300 card at address: 0")
             Call MSTEP3_END()
@@ -64,9 +64,9 @@ Partial Friend Class MSERVO
             ' registration.
             Call set_parameter()
             ' These shared variables are only reset when a card was found.
-            axis = 1 'initial parameter var
-            direction = 0
-            plane = 1
+            axis = X_axis 'initial parameter var
+            direction = CW
+            plane = XY_plane
             Pulse = 0
             x = 0
             y = 0
@@ -107,12 +107,12 @@ Partial Friend Class MSERVO
         ' The card is reset while the library is still open, and MSTEP3_END comes last. With no
         ' card, Load has already ended the library.
         If cp1.Exist = 0 Then Exit Sub
-        Call MSTEP3_RESET_SYSTEM(0)
+        Call MSTEP3_RESET_SYSTEM(CARD1)
         Call MSTEP3_END()
     End Sub
 
     Private Sub INTP_Xyz_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles INTP_Xyz.Click
-        If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
+        If (MSTEP3_IS_X_STOP(CARD1) = 0 Or MSTEP3_IS_Y_STOP(CARD1) = 0 Or MSTEP3_IS_Z_STOP(CARD1) = 0) Then
             MsgBox("Motor's rotating, can't execute this command")
         Else
             INTPxyzDialog.Show()
@@ -120,7 +120,7 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub IntpArc_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntpArc.Click
-        If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
+        If (MSTEP3_IS_X_STOP(CARD1) = 0 Or MSTEP3_IS_Y_STOP(CARD1) = 0 Or MSTEP3_IS_Z_STOP(CARD1) = 0) Then
             MsgBox("Motor's rotating, can't execute this command")
         Else
             IntpArcDialog.Show()
@@ -128,7 +128,7 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub IntpCircle_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntpCircle.Click
-        If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
+        If (MSTEP3_IS_X_STOP(CARD1) = 0 Or MSTEP3_IS_Y_STOP(CARD1) = 0 Or MSTEP3_IS_Z_STOP(CARD1) = 0) Then
             MsgBox("Motor's rotating, can't execute this command")
         Else
             IntpCircleDialog.Show()
@@ -136,7 +136,7 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub IntpLine_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntpLine.Click
-        If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
+        If (MSTEP3_IS_X_STOP(CARD1) = 0 Or MSTEP3_IS_Y_STOP(CARD1) = 0 Or MSTEP3_IS_Z_STOP(CARD1) = 0) Then
             MsgBox("Motor's rotating, can't execute this command")
         Else
             IntpLineDialog.Show()
@@ -144,7 +144,7 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub IntpPulse_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles IntpPulse.Click
-        If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
+        If (MSTEP3_IS_X_STOP(CARD1) = 0 Or MSTEP3_IS_Y_STOP(CARD1) = 0 Or MSTEP3_IS_Z_STOP(CARD1) = 0) Then
             MsgBox("Motor's rotating, can't execute this command")
         Else
             IntpPulseDialog.Show()
@@ -152,15 +152,15 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub MT_Click()
-        Call MSTEP3_INTP_LINE(0, 5000, -5000, 1000) 'Draw a LINE with x = 5000, y = -5000, speed = 1000
+        Call MSTEP3_INTP_LINE(CARD1, 5000, -5000, 1000) 'Draw a LINE with x = 5000, y = -5000, speed = 1000
         ' Both axes of the line are waited out before the circle is issued.
-        Call MSTEP3_WAIT_X(0)
-        Call MSTEP3_WAIT_Y(0)
-        Call MSTEP3_INTP_CIRCLE(0, 5000, -5000, 0, 500)
-        Call MSTEP3_WAIT_X(0)
-        Call MSTEP3_WAIT_Y(0)
-        Call MSTEP3_WAIT_Z(0)
-        Call MSTEP3_STOP_ALL(0)
+        Call MSTEP3_WAIT_X(CARD1)
+        Call MSTEP3_WAIT_Y(CARD1)
+        Call MSTEP3_INTP_CIRCLE(CARD1, 5000, -5000, CW, 500)
+        Call MSTEP3_WAIT_X(CARD1)
+        Call MSTEP3_WAIT_Y(CARD1)
+        Call MSTEP3_WAIT_Z(CARD1)
+        Call MSTEP3_STOP_ALL(CARD1)
     End Sub
 
     Private Sub PresetPosition_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PresetPosition.Click
@@ -168,7 +168,7 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub PulseMove_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PulseMove.Click
-        If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
+        If (MSTEP3_IS_X_STOP(CARD1) = 0 Or MSTEP3_IS_Y_STOP(CARD1) = 0 Or MSTEP3_IS_Z_STOP(CARD1) = 0) Then
             MsgBox("Motor's rotating, can't execute this command")
         Else
             AxisPulse.Show()
@@ -177,7 +177,7 @@ Partial Friend Class MSERVO
 
     Private Sub ResetSystem_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ResetSystem.Click
         ' set_parameter reapplies the values held in cp1 after the reset.
-        Call MSTEP3_RESET_SYSTEM(0)
+        Call MSTEP3_RESET_SYSTEM(CARD1)
         Call set_parameter()
     End Sub
 
@@ -186,7 +186,7 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub StopAll_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles StopAll.Click
-        Call MSTEP3_STOP_ALL(0)
+        Call MSTEP3_STOP_ALL(CARD1)
     End Sub
 
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
@@ -198,17 +198,17 @@ Partial Friend Class MSERVO
         ' The card is only read when registration found a card, as Load ends the library
         ' otherwise. The cp1 fields then keep their previous values.
         If cp1.Exist = 1 Then
-            cp1.Ip = MSTEP3_DI(0)
-            cp1.Msc = MSTEP3_MSC(0)
-            Call MSTEP3_GET_CARD(0)
-            cp1.Ls = MSTEP3_GET_LIMIT(0)
-            cp1.P1 = MSTEP3_GET_P1(0)
-            cp1.XC = MSTEP3_GET_XC(0)
-            cp1.XP = MSTEP3_GET_XP(0)
-            cp1.YC = MSTEP3_GET_YC(0)
-            cp1.YP = MSTEP3_GET_YP(0)
-            cp1.ZC = MSTEP3_GET_ZC(0)
-            cp1.ZP = MSTEP3_GET_ZP(0)
+            cp1.Ip = MSTEP3_DI(CARD1)
+            cp1.Msc = MSTEP3_MSC(CARD1)
+            Call MSTEP3_GET_CARD(CARD1)
+            cp1.Ls = MSTEP3_GET_LIMIT(CARD1)
+            cp1.P1 = MSTEP3_GET_P1(CARD1)
+            cp1.XC = MSTEP3_GET_XC(CARD1)
+            cp1.XP = MSTEP3_GET_XP(CARD1)
+            cp1.YC = MSTEP3_GET_YC(CARD1)
+            cp1.YP = MSTEP3_GET_YP(CARD1)
+            cp1.ZC = MSTEP3_GET_ZC(CARD1)
+            cp1.ZP = MSTEP3_GET_ZP(CARD1)
         End If
         ' Lamp n shows the bit with mask 2^(n-1), so ip1(3) follows mask 4 and ip1(8) follows
         ' mask 128.
@@ -323,14 +323,15 @@ Partial Friend Class MSERVO
                 ZencMode.Text = "DIR/PULSE"
         End Select
 
-        ' Bits 8 and 64 of each mode byte drive these boxes. &H4C, &H4D, &H5C and &H6D have
-        ' both bits set, so both boxes are checked. &H14 (0001 0100) has neither bit set.
-        X_oe.CheckState = checkH2(cp1.X_mode, 8)
-        X_ext.CheckState = checkH2(cp1.X_mode, 64)
-        Y_oe.CheckState = checkH2(cp1.Y_mode, 8)
-        Y_ext.CheckState = checkH2(cp1.Y_mode, 64)
-        Z_oe.CheckState = checkH2(cp1.Z_mode, 8)
-        Z_ext.CheckState = checkH2(cp1.Z_mode, 64)
+        ' The DDA_OE (8) and ENC_EXTERNAL (64) bits of each mode byte drive these boxes. &H4C,
+        ' &H4D, &H5C and &H6D have both bits set, so both boxes are checked. &H14 (0001 0100) has
+        ' neither bit set.
+        X_oe.CheckState = checkH2(cp1.X_mode, DDA_OE)
+        X_ext.CheckState = checkH2(cp1.X_mode, ENC_EXTERNAL)
+        Y_oe.CheckState = checkH2(cp1.Y_mode, DDA_OE)
+        Y_ext.CheckState = checkH2(cp1.Y_mode, ENC_EXTERNAL)
+        Z_oe.CheckState = checkH2(cp1.Z_mode, DDA_OE)
+        Z_ext.CheckState = checkH2(cp1.Z_mode, ENC_EXTERNAL)
 
         XC.Text = Str(cp1.XC)
         XP.Text = Str(cp1.XP)
@@ -342,7 +343,7 @@ Partial Friend Class MSERVO
     End Sub
 
     Private Sub UDTEST_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles UDTEST.Click
-        If (MSTEP3_IS_X_STOP(0) = 0 Or MSTEP3_IS_Y_STOP(0) = 0 Or MSTEP3_IS_Z_STOP(0) = 0) Then
+        If (MSTEP3_IS_X_STOP(CARD1) = 0 Or MSTEP3_IS_Y_STOP(CARD1) = 0 Or MSTEP3_IS_Z_STOP(CARD1) = 0) Then
             MsgBox("Motor's rotating, can't execute this command")
         Else
             ' Wait for any earlier interpolation to finish before the first segment is issued.
@@ -353,19 +354,19 @@ Partial Friend Class MSERVO
             Loop While MSTEP3_INTP_STOP() <> 0 'not finished
             ' Each segment is issued only after MSTEP3_INTP_STOP has returned 0, so no segment
             ' starts while another is still running.
-            Call MSTEP3_INTP_XYZ02(0, 1000, 1000, 0, &H14, 1)
+            Call MSTEP3_INTP_XYZ02(CARD1, 1000, 1000, 0, &H14, 1)
             Do
                 System.Windows.Forms.Application.DoEvents()
             Loop While MSTEP3_INTP_STOP() <> 0 'not finished
-            Call MSTEP3_INTP_XYZ02(0, 2000, 1000, 0, &H16, 1)
+            Call MSTEP3_INTP_XYZ02(CARD1, 2000, 1000, 0, &H16, 1)
             Do
                 System.Windows.Forms.Application.DoEvents()
             Loop While MSTEP3_INTP_STOP() <> 0 'not finished
-            Call MSTEP3_INTP_XYZ02(0, 2000, 2000, 0, &H18, 1)
+            Call MSTEP3_INTP_XYZ02(CARD1, 2000, 2000, 0, &H18, 1)
             Do
                 System.Windows.Forms.Application.DoEvents()
             Loop While MSTEP3_INTP_STOP() <> 0 'not finished
-            Call MSTEP3_INTP_XYZ02(0, 1000, 2000, 0, &H1A, 1)
+            Call MSTEP3_INTP_XYZ02(CARD1, 1000, 2000, 0, &H1A, 1)
             Do
                 System.Windows.Forms.Application.DoEvents()
             Loop While MSTEP3_INTP_STOP() <> 0 'not finished
@@ -373,42 +374,42 @@ Partial Friend Class MSERVO
             ' and only then is STOP_ALL called.
             Do
                 System.Windows.Forms.Application.DoEvents()
-            Loop While MSTEP3_IS_X_STOP(0) = 0 'not finished
-            Call MSTEP3_STOP_ALL(0)
-            Call MSTEP3_INTP_LINE02(0, 1, 10000, -10000, 200, 0)
+            Loop While MSTEP3_IS_X_STOP(CARD1) = 0 'not finished
+            Call MSTEP3_STOP_ALL(CARD1)
+            Call MSTEP3_INTP_LINE02(CARD1, XY_plane, 10000, -10000, 200, 0)
             Do
                 System.Windows.Forms.Application.DoEvents()
             Loop While MSTEP3_INTP_STOP() <> 0
-            Call MSTEP3_INTP_LINE02(0, 1, -10000, 10000, 200, 0)
+            Call MSTEP3_INTP_LINE02(CARD1, XY_plane, -10000, 10000, 200, 0)
             Do
                 System.Windows.Forms.Application.DoEvents()
             Loop While MSTEP3_INTP_STOP() <> 0 'not finished
-            Call MSTEP3_INTP_XYZ02(0, 5000, -10000, -4000, 200, 0)
+            Call MSTEP3_INTP_XYZ02(CARD1, 5000, -10000, -4000, 200, 0)
             Do
                 System.Windows.Forms.Application.DoEvents()
             Loop While MSTEP3_INTP_STOP() <> 0 'not finished
             ' All three axes must report stopped before STOP_ALL and the circle that follows.
             Do
                 System.Windows.Forms.Application.DoEvents()
-            Loop While MSTEP3_IS_X_STOP(0) = 0 'not finished
+            Loop While MSTEP3_IS_X_STOP(CARD1) = 0 'not finished
             Do
                 System.Windows.Forms.Application.DoEvents()
-            Loop While MSTEP3_IS_Y_STOP(0) = 0 'not finished
+            Loop While MSTEP3_IS_Y_STOP(CARD1) = 0 'not finished
             Do
                 System.Windows.Forms.Application.DoEvents()
-            Loop While MSTEP3_IS_Z_STOP(0) = 0 'not finished
-            Call MSTEP3_STOP_ALL(0)
-            Call MSTEP3_INTP_CIRCLE02(0, 1, 5000, -5000, 0, 200, 0)
+            Loop While MSTEP3_IS_Z_STOP(CARD1) = 0 'not finished
+            Call MSTEP3_STOP_ALL(CARD1)
+            Call MSTEP3_INTP_CIRCLE02(CARD1, XY_plane, 5000, -5000, CW, 200, 0)
             Do
                 System.Windows.Forms.Application.DoEvents()
             Loop While MSTEP3_INTP_STOP() <> 0 'not finished
             Do
                 System.Windows.Forms.Application.DoEvents()
-            Loop While MSTEP3_IS_X_STOP(0) = 0 'not finished
+            Loop While MSTEP3_IS_X_STOP(CARD1) = 0 'not finished
             Do
                 System.Windows.Forms.Application.DoEvents()
-            Loop While MSTEP3_IS_Y_STOP(0) = 0 'not finished
-            Call MSTEP3_STOP_ALL(0)
+            Loop While MSTEP3_IS_Y_STOP(CARD1) = 0 'not finished
+            Call MSTEP3_STOP_ALL(CARD1)
         End If
     End Sub
 
@@ -417,7 +418,7 @@ Partial Friend Class MSERVO
         Dim kept As MSTEP32.CardParameters = cp1
         Try
             ' The new address is only stored in cp1. The card is not registered again here, and
-            ' every card call in this form passes card number 0.
+            ' every card call in this form passes CARD1.
             cp1.Address = CInt(Val(pAddress.Text))
             ' Val returns 0 for text that does not start with a number. CByte throws an
             ' OverflowException outside 0 to 255, and CInt rounds halves to even, so "300" is

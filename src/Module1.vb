@@ -55,12 +55,12 @@ Module Module1
     Public Sub set_parameter()
         ' The reset runs first so every setting below is applied after it. Servo on is the last
         ' step.
-        Call mstep32.MSTEP3_RESET_SYSTEM(0)
-        Call mstep32.MSTEP3_SET_NC(0, 0)
-        mstep32.MSTEP3_SET_CONTROL_MODE(0, cp1.X_mode, cp1.Y_mode, cp1.Z_mode)
-        Call mstep32.MSTEP3_SET_VAR(0, cp1.DDA, cp1.AD, cp1.LSP, cp1.HSP, cp1.Arc_speed)
-        mstep32.MSTEP3_SET_DEFDIR(0, cp1.X_dir, cp1.Y_dir, cp1.Z_dir)
-        mstep32.MSTEP3_SET_SERVO_ON(0, cp1.X_son, cp1.Y_son, cp1.Z_son)
+        Call mstep32.MSTEP3_RESET_SYSTEM(CARD1)
+        Call mstep32.MSTEP3_SET_NC(CARD1, 0)
+        mstep32.MSTEP3_SET_CONTROL_MODE(CARD1, cp1.X_mode, cp1.Y_mode, cp1.Z_mode)
+        Call mstep32.MSTEP3_SET_VAR(CARD1, cp1.DDA, cp1.AD, cp1.LSP, cp1.HSP, cp1.Arc_speed)
+        mstep32.MSTEP3_SET_DEFDIR(CARD1, cp1.X_dir, cp1.Y_dir, cp1.Z_dir)
+        mstep32.MSTEP3_SET_SERVO_ON(CARD1, cp1.X_son, cp1.Y_son, cp1.Z_son)
     End Sub
     ''' <summary>
     ''' sp is late-bound, so any object with a BackColor works. Red means set and black means clear.

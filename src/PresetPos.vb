@@ -7,7 +7,7 @@ Friend Class PresetPos
         axis = SelectAxis.SelectedIndex + 1
 		' Val reads only the leading number, so "12mm" gives 12 and blank text gives 0.
 		long_value = Val(eValue.Text)
-        Call MSTEP3_PRESET_POSITION(0, axis, long_value)
+        Call MSTEP3_PRESET_POSITION(CARD1, axis, long_value)
 		Me.Close()
 	End Sub
 	
