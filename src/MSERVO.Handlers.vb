@@ -415,7 +415,7 @@ Partial Friend Class MSERVO
 
     Private Sub Uparameter_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Uparameter.Click
         ' A value that does not fit leaves cp1 as the card has it, and nothing is sent.
-        Dim kept As MSTEP32.CardParameters = cp1
+        Dim kept As mstep32.CardParameters = cp1
         Try
             ' The new address is only stored in cp1. The card is not registered again here, and
             ' every card call in this form passes CARD1.

@@ -5,7 +5,7 @@ Module Module1
     ''' The dialog reads and writes XPulse, YPulse, ZPulse and speed, so the last entered values
     ''' reappear each time it opens.
     ''' </summary>
-    Public cp1 As MSTEP32.CardParameters
+    Public cp1 As mstep32.CardParameters
     Public axis As Integer
     Public direction As Integer
     Public Pulse As Integer
